@@ -290,10 +290,10 @@ Public Class Form1
         sHTML = sHTML.Replace("[WeeksinaYear]", txtD2.Text.Trim)
 
         sHTML = sHTML.Replace("[DPAperyear]", txtB8.Text.Trim)
-        sHTML = sHTML.Replace("[PayperMonth]", txtC8.Text.Trim)
-        sHTML = sHTML.Replace("[PayperDay(365)]", txtD8.Text.Trim)
-        sHTML = sHTML.Replace("[PayperHour(continuous)]", txtE8.Text.Trim)
-        sHTML = sHTML.Replace("[PayperWeek]", txtF8.Text.Trim)
+        sHTML = sHTML.Replace("[PayperMonth]", txtE8.Text.Trim)
+        sHTML = sHTML.Replace("[PayperDay(365)]", txtC8.Text.Trim)
+        sHTML = sHTML.Replace("[PayperHour(continuous)]", txtF8.Text.Trim)
+        sHTML = sHTML.Replace("[PayperWeek]", txtD8.Text.Trim)
 
         sHTML = sHTML.Replace("[ProductValue]", txtB13.Text.Trim)
         sHTML = sHTML.Replace("[TargetItemsperMonth]", txtF13.Text.Trim)
@@ -304,17 +304,17 @@ Public Class Form1
         sHTML = sHTML.Replace("[TargetItemsperWeek]", txtE13.Text.Trim)
 
         sHTML = sHTML.Replace("[BaseProductValue]", txtB17.Text.Trim)
-        sHTML = sHTML.Replace("[Commission/Sale]", txtC17.Text.Trim)
-        sHTML = sHTML.Replace("[Commission]", txtD17.Text.Trim)
+        sHTML = sHTML.Replace("[Commission/Sale]", txtD17.Text.Trim)
+        sHTML = sHTML.Replace("[Commission]", txtC17.Text.Trim)
         sHTML = sHTML.Replace("[PVafterCommission]", txtE17.Text.Trim)
 
         sHTML = sHTML.Replace("[TargetWorkHours]", txtC24.Text.Trim)
-        sHTML = sHTML.Replace("[TargetWorkHours/Week]", txtD24.Text.Trim)
-        sHTML = sHTML.Replace("[TargetWorkDays/Week]", txtE24.Text.Trim)
+        sHTML = sHTML.Replace("[TargetWorkHours/Week]", txtE24.Text.Trim)
+        sHTML = sHTML.Replace("[TargetWorkDays/Week]", txtD24.Text.Trim)
         sHTML = sHTML.Replace("[TargetWorkHours/Month]", txtF24.Text.Trim)
         sHTML = sHTML.Replace("[TargetWorkDays/Year]", txtD27.Text.Trim)
-        sHTML = sHTML.Replace("[ADJPay/HourWorked]", txtE27.Text.Trim)
-        sHTML = sHTML.Replace("[TargetWorkHours/Year]", txtF27.Text.Trim)
+        sHTML = sHTML.Replace("[ADJPay/HourWorked]", txtF27.Text.Trim)
+        sHTML = sHTML.Replace("[TargetWorkHours/Year]", txtE27.Text.Trim)
 
         Return sHTML
 
