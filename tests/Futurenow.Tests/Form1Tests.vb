@@ -40,14 +40,19 @@ Public Class Form1Tests
         Return timer
     End Function
 
-    <Fact>
-    Public Sub PlanCalculationGivesTheWorkedFigures()
+    ' The worked example in ClacValues' comments.
+    Friend Shared Sub EnterWorkedPlan(ByVal form As Form1)
         form.txtA2.Text = "100000"
         form.txtB2.Text = "5"
         form.txtB17.Text = "500"
         form.txtC17.Text = "20"
         form.txtC24.Text = "8"
         form.txtD24.Text = "5"
+    End Sub
+
+    <Fact>
+    Public Sub PlanCalculationGivesTheWorkedFigures()
+        EnterWorkedPlan(form)
 
         Dim expected As New Dictionary(Of TextBox, String) From {
             {form.txtB8, "20000"}, {form.txtC8, "54.79"}, {form.txtD8, "384.62"}, {form.txtE8, "1666.67"}, {form.txtF8, "2.28"},

@@ -43,12 +43,7 @@ Public Class PrintTests
         Assert.False(File.Exists(path))
 
         form.txtName.Text = "Ann Lee"
-        form.txtA2.Text = "100000"
-        form.txtB2.Text = "5"
-        form.txtB17.Text = "500"
-        form.txtC17.Text = "20"
-        form.txtC24.Text = "8"
-        form.txtD24.Text = "5"
+        Form1Tests.EnterWorkedPlan(form)
         Form1Tests.WhenDialogOpens(Sub(dialog) dialog.Close())
         form.mnuPrint.PerformClick()
 
