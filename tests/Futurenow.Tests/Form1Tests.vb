@@ -1,8 +1,3 @@
-Imports System.Reflection
-Imports System.Windows.Forms
-Imports Futurenow
-Imports Xunit
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class Form1Tests
@@ -25,7 +20,7 @@ Public Class Form1Tests
 
     ' A modal dialog blocks the click that opens it, so a timer started before the click hands the
     ' first open form other than Form1 to the action, which must close it.
-    Friend Shared Function WhenDialogOpens(ByVal action As Action(Of Form)) As Timer
+    Friend Shared Sub WhenDialogOpens(ByVal action As Action(Of Form))
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
                                    For Each open As Form In Application.OpenForms
@@ -37,8 +32,7 @@ Public Class Form1Tests
                                    Next
                                End Sub
         timer.Start()
-        Return timer
-    End Function
+    End Sub
 
     ' The worked example in ClacValues' comments.
     Friend Shared Sub EnterWorkedPlan(ByVal form As Form1)

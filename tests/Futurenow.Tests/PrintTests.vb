@@ -1,10 +1,3 @@
-Imports System.IO
-Imports System.Reflection
-Imports System.Text.RegularExpressions
-Imports System.Windows.Forms
-Imports Futurenow
-Imports Xunit
-
 Public Class PrintTests
     Implements IDisposable
 
