@@ -78,6 +78,16 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub CutKeyInANumberBoxIsLeftToTheBoxNotTakenByAMenu()
+        form.txtA2.Text = "123"
+        ' A menu item that took Ctrl+X would run here; File > Exit's End would end the test run.
+        Dim cut As Keys = Keys.Control Or Keys.X
+        Dim key As New Message With {.Msg = &H100, .WParam = New IntPtr(Keys.X), .HWnd = form.txtA2.Handle}
+        Dim taken = GetType(Control).GetMethod("ProcessCmdKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form.txtA2, New Object() {key, cut})
+        Assert.False(CBool(taken))
+    End Sub
+
+    <Fact>
     Public Sub WorkDaysAreHeldBetween240And365WhenFocusLeaves()
         form.txtC2.Text = "400"
         Raise(form.txtC2, "OnLeave", EventArgs.Empty)
