@@ -572,10 +572,10 @@ Public Class Form1
     End Sub
     Private Sub PrintReport()
         SaveFileDialog1.Filter = "PDF Files (*.pdf)|*.pdf"
-        SaveFileDialog1.ShowDialog()
+        Dim result As DialogResult = SaveFileDialog1.ShowDialog()
         Try
-            ' An empty file name means no file was chosen.
-            If SaveFileDialog1.FileName.Trim = "" Then
+            ' A cancelled dialog or an empty file name means no file was chosen.
+            If result <> DialogResult.OK OrElse SaveFileDialog1.FileName.Trim = "" Then
                 Exit Sub
             End If
 

@@ -37,7 +37,7 @@ Public Class PrintTests
 
         form.txtName.Text = "Ann Lee"
         Form1Tests.EnterWorkedPlan(form)
-        Form1Tests.WhenDialogOpens(Sub(dialog) dialog.Close())
+        Form1Tests.WhenDialogOpens(Sub(dialog) CType(dialog.AcceptButton, Button).PerformClick())
         form.mnuPrint.PerformClick()
 
         ' The page's text runs in order; a caption that wraps in its cell is joined again by spaces.
@@ -49,5 +49,11 @@ Public Class PrintTests
                           "Target Work Hours/Week 40", "Target Work Hours/Year 1920", "ADJ Pay/Hour Worked 6.85"}
             Assert.Contains(line, shown)
         Next
+
+        ' Printing again and cancelling the save dialog writes nothing under the last file name.
+        File.Delete(path)
+        Form1Tests.WhenDialogOpens(Sub(dialog) CType(dialog.CancelButton, Button).PerformClick())
+        form.mnuPrint.PerformClick()
+        Assert.False(File.Exists(path))
     End Sub
 End Class
