@@ -235,7 +235,8 @@ Public Class Form1
     End Sub
     ''' <summary>
     ''' Sends the filled emailnew.html template from the executable's folder. Any failure, including
-    ''' a missing template or an SMTP error, ends in a message box rather than an exception.
+    ''' a missing template or an SMTP error, ends in a message box rather than an exception. The
+    ''' account's password is read from the FUTURENOW_SMTP_PASSWORD environment variable.
     ''' </summary>
     Private Sub SendMail()
         Try
@@ -259,7 +260,7 @@ Public Class Form1
             client.Port = 587
             client.EnableSsl = True
             client.Timeout = 50000
-            client.Credentials = New System.Net.NetworkCredential("mailer@futurenow.example", "YOUR_SMTP_PASSWORD")
+            client.Credentials = New System.Net.NetworkCredential("mailer@futurenow.example", Environment.GetEnvironmentVariable("FUTURENOW_SMTP_PASSWORD"))
             client.Send(message)
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show("Email sending fail due to smtp error: " + ex.Message.ToString(), "FutureNow")
