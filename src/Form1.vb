@@ -248,6 +248,7 @@ Public Class Form1
             Dim sHTML As String = ""
             Dim reader As TextReader = New StreamReader(Application.StartupPath & "\emailnew.html")
             sHTML = reader.ReadToEnd
+            reader.Close()
             message.Body = SetValues(sHTML)
             message.IsBodyHtml = True
             message.From = New MailAddress("mailer@futurenow.example", "FutureNow")
