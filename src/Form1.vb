@@ -331,7 +331,7 @@ Public Class Form1
 
         KeyAscii = CShort(Asc(e.KeyChar))
 
-        Call AcceptKeys(KeyAscii, KeyTypes.Float)
+        Call AcceptKeys(KeyAscii, KeyTypes.Float, txtA2.Text)
 
         If KeyAscii = 0 Then
 
@@ -419,7 +419,7 @@ Public Class Form1
 
         KeyAscii = CShort(Asc(e.KeyChar))
 
-        Call AcceptKeys(KeyAscii, KeyTypes.Float)
+        Call AcceptKeys(KeyAscii, KeyTypes.Float, txtB2.Text)
 
         If KeyAscii = 0 Then
 
@@ -432,7 +432,7 @@ Public Class Form1
 
         KeyAscii = CShort(Asc(e.KeyChar))
 
-        Call AcceptKeys(KeyAscii, KeyTypes.Float)
+        Call AcceptKeys(KeyAscii, KeyTypes.Float, txtC2.Text)
 
         If KeyAscii = 0 Then
 
@@ -445,7 +445,7 @@ Public Class Form1
 
         KeyAscii = CShort(Asc(e.KeyChar))
 
-        Call AcceptKeys(KeyAscii, KeyTypes.Float)
+        Call AcceptKeys(KeyAscii, KeyTypes.Float, txtC3.Text)
 
         If KeyAscii = 0 Then
 
@@ -458,7 +458,7 @@ Public Class Form1
 
         KeyAscii = CShort(Asc(e.KeyChar))
 
-        Call AcceptKeys(KeyAscii, KeyTypes.Float)
+        Call AcceptKeys(KeyAscii, KeyTypes.Float, txtD2.Text)
 
         If KeyAscii = 0 Then
 
@@ -471,7 +471,7 @@ Public Class Form1
 
         KeyAscii = CShort(Asc(e.KeyChar))
 
-        Call AcceptKeys(KeyAscii, KeyTypes.Float)
+        Call AcceptKeys(KeyAscii, KeyTypes.Float, txtE2.Text)
 
         If KeyAscii = 0 Then
 
@@ -484,7 +484,7 @@ Public Class Form1
 
         KeyAscii = CShort(Asc(e.KeyChar))
 
-        Call AcceptKeys(KeyAscii, KeyTypes.Float)
+        Call AcceptKeys(KeyAscii, KeyTypes.Float, txtF2.Text)
 
         If KeyAscii = 0 Then
 
@@ -497,7 +497,7 @@ Public Class Form1
 
         KeyAscii = CShort(Asc(e.KeyChar))
 
-        Call AcceptKeys(KeyAscii, KeyTypes.Float)
+        Call AcceptKeys(KeyAscii, KeyTypes.Float, txtG2.Text)
 
         If KeyAscii = 0 Then
 
@@ -510,7 +510,7 @@ Public Class Form1
 
         KeyAscii = CShort(Asc(e.KeyChar))
 
-        Call AcceptKeys(KeyAscii, KeyTypes.Float)
+        Call AcceptKeys(KeyAscii, KeyTypes.Float, txtH2.Text)
 
         If KeyAscii = 0 Then
 
@@ -523,7 +523,7 @@ Public Class Form1
 
         KeyAscii = CShort(Asc(e.KeyChar))
 
-        Call AcceptKeys(KeyAscii, KeyTypes.Float)
+        Call AcceptKeys(KeyAscii, KeyTypes.Float, txtB17.Text)
 
         If KeyAscii = 0 Then
 
@@ -536,7 +536,7 @@ Public Class Form1
 
         KeyAscii = CShort(Asc(e.KeyChar))
 
-        Call AcceptKeys(KeyAscii, KeyTypes.Float)
+        Call AcceptKeys(KeyAscii, KeyTypes.Float, txtC17.Text)
 
         If KeyAscii = 0 Then
 
@@ -549,7 +549,7 @@ Public Class Form1
 
         KeyAscii = CShort(Asc(e.KeyChar))
 
-        Call AcceptKeys(KeyAscii, KeyTypes.Float)
+        Call AcceptKeys(KeyAscii, KeyTypes.Float, txtC24.Text)
 
         If KeyAscii = 0 Then
 
@@ -562,7 +562,7 @@ Public Class Form1
 
         KeyAscii = CShort(Asc(e.KeyChar))
 
-        Call AcceptKeys(KeyAscii, KeyTypes.Float)
+        Call AcceptKeys(KeyAscii, KeyTypes.Float, txtD24.Text)
 
         If KeyAscii = 0 Then
 
