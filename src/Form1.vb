@@ -21,7 +21,7 @@ Public Class Form1
     ''' and Double division does not throw, so a zero divisor leaves a non-finite value in the box
     ''' instead of raising an error.
     ''' </summary>
-    Private Sub ClacValues()
+    Private Sub CalcValues()
         ' Each line reads the rounded text the line before wrote, so the order of these lines must
         ' be kept. For example, 100000 over 5 years gives 20000 a year. At 365 days, 52 weeks and
         ' 12 months that is 54.79 a day, 384.62 a week and 1666.67 a month.
@@ -68,48 +68,48 @@ Public Class Form1
         txtA2.BackColor = Color.White
     End Sub
     Private Sub txtA2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA2.TextChanged
-        ClacValues()
+        CalcValues()
     End Sub
     Private Sub txtB2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB2.TextChanged
-        ClacValues()
+        CalcValues()
     End Sub
     Private Sub txtC2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC2.TextChanged
-        ClacValues()
+        CalcValues()
     End Sub
     Private Sub txtC3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC3.TextChanged
-        ClacValues()
+        CalcValues()
     End Sub
     Private Sub txtD2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD2.TextChanged
-        ClacValues()
+        CalcValues()
     End Sub
     Private Sub txtE2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtE2.TextChanged
-        ClacValues()
+        CalcValues()
     End Sub
     Private Sub txtF2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtF2.TextChanged
-        ClacValues()
+        CalcValues()
     End Sub
     Private Sub txtG2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtG2.TextChanged
-        ClacValues()
+        CalcValues()
     End Sub
     Private Sub txtH2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtH2.TextChanged
-        ClacValues()
+        CalcValues()
     End Sub
     Private Sub txtB17_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB17.TextChanged
-        ClacValues()
+        CalcValues()
     End Sub
     Private Sub txtC17_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC17.TextChanged
-        ' Caps the percentage at 100. Writing Text raises TextChanged again, so ClacValues runs
+        ' Caps the percentage at 100. Writing Text raises TextChanged again, so CalcValues runs
         ' twice; the second pass reads 100 and does not clamp again.
         If Val(txtC17.Text) > 100 Then
             txtC17.Text = 100
         End If
-        ClacValues()
+        CalcValues()
     End Sub
     Private Sub txtC24_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC24.TextChanged
-        ClacValues()
+        CalcValues()
     End Sub
     Private Sub txtD24_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD24.TextChanged
-        ClacValues()
+        CalcValues()
     End Sub
     Private Sub btnPersnolInformation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPersnolInformation.Click
         frmPersonalInfo.ShowDialog()
@@ -323,7 +323,7 @@ Public Class Form1
 
     End Function
     ''' <summary>
-    ''' The filter applies only to typed keys. Pasted text or text set in code reaches ClacValues
+    ''' The filter applies only to typed keys. Pasted text or text set in code reaches CalcValues
     ''' unfiltered, where Val reads any leading number.
     ''' </summary>
     Private Sub txtA2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtA2.KeyPress

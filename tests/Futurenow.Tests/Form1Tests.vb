@@ -34,7 +34,7 @@ Public Class Form1Tests
         timer.Start()
     End Sub
 
-    ' The worked example in ClacValues' comments.
+    ' The worked example in CalcValues' comments.
     Friend Shared Sub EnterWorkedPlan(ByVal form As Form1)
         form.txtA2.Text = "100000"
         form.txtB2.Text = "5"
