@@ -105,7 +105,7 @@ Partial Class Form1
         Me.Label37 = New System.Windows.Forms.Label
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.mnuFileMenu = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnuNew = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.mnuPrint = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
@@ -1025,18 +1025,18 @@ Partial Class Form1
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFileMenu, Me.ToolStripSeparator1, Me.mnuPrint, Me.ToolStripSeparator2, Me.mnuAbout, Me.ToolStripSeparator3, Me.mnuVisitWebsite, Me.ToolStripSeparator4, Me.mnuExit})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuNew, Me.ToolStripSeparator1, Me.mnuPrint, Me.ToolStripSeparator2, Me.mnuAbout, Me.ToolStripSeparator3, Me.mnuVisitWebsite, Me.ToolStripSeparator4, Me.mnuExit})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.ShortcutKeyDisplayString = ""
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(35, 20)
         Me.FileToolStripMenuItem.Text = "File"
         '
-        'mnuFileMenu
+        'mnuNew
         '
-        Me.mnuFileMenu.Name = "mnuFileMenu"
-        Me.mnuFileMenu.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.N), System.Windows.Forms.Keys)
-        Me.mnuFileMenu.Size = New System.Drawing.Size(188, 22)
-        Me.mnuFileMenu.Text = "New"
+        Me.mnuNew.Name = "mnuNew"
+        Me.mnuNew.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.N), System.Windows.Forms.Keys)
+        Me.mnuNew.Size = New System.Drawing.Size(188, 22)
+        Me.mnuNew.Text = "New"
         '
         'ToolStripSeparator1
         '
@@ -1307,7 +1307,7 @@ Partial Class Form1
     Friend WithEvents Label38 As System.Windows.Forms.Label
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mnuFileMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuNew As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuPrint As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuAbout As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuVisitWebsite As System.Windows.Forms.ToolStripMenuItem

@@ -643,7 +643,7 @@ Public Class Form1
         End Try
     End Function
 
-    Private Sub mnuFileMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileMenu.Click
+    Private Sub mnuNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNew.Click
         ' Each assignment raises TextChanged, so the outputs are recalculated eight times and end
         ' up computed from blanks. The constants in D2 to H2 and the personal details are kept.
         ' Clearing C2 and C3 here bypasses the 240 to 365 clamp, which runs only on Leave.

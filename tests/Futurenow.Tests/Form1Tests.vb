@@ -118,7 +118,7 @@ Public Class Form1Tests
         form.txtName.Text = "Ann"
         form.txtD2.Text = "50"
 
-        form.mnuFileMenu.PerformClick()
+        form.mnuNew.PerformClick()
 
         For Each box In inputs
             Assert.Equal(box.Name & "=", box.Name & "=" & box.Text)
