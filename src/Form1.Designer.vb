@@ -66,7 +66,7 @@ Partial Class Form1
         Me.Label31 = New System.Windows.Forms.Label
         Me.Label30 = New System.Windows.Forms.Label
         Me.Label29 = New System.Windows.Forms.Label
-        Me.btnPersnolInformation = New System.Windows.Forms.Button
+        Me.btnPersonalInformation = New System.Windows.Forms.Button
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog
         Me.Label3 = New System.Windows.Forms.Label
@@ -589,15 +589,15 @@ Partial Class Form1
         Me.Label29.TabIndex = 61
         Me.Label29.Text = "Target Work Days/Year"
         '
-        'btnPersnolInformation
+        'btnPersonalInformation
         '
-        Me.btnPersnolInformation.Location = New System.Drawing.Point(458, 604)
-        Me.btnPersnolInformation.Name = "btnPersnolInformation"
-        Me.btnPersnolInformation.Size = New System.Drawing.Size(119, 37)
-        Me.btnPersnolInformation.TabIndex = 73
-        Me.btnPersnolInformation.Text = "Persnol Information"
-        Me.btnPersnolInformation.UseVisualStyleBackColor = True
-        Me.btnPersnolInformation.Visible = False
+        Me.btnPersonalInformation.Location = New System.Drawing.Point(458, 604)
+        Me.btnPersonalInformation.Name = "btnPersonalInformation"
+        Me.btnPersonalInformation.Size = New System.Drawing.Size(119, 37)
+        Me.btnPersonalInformation.TabIndex = 73
+        Me.btnPersonalInformation.Text = "Persnol Information"
+        Me.btnPersonalInformation.UseVisualStyleBackColor = True
+        Me.btnPersonalInformation.Visible = False
         '
         'PictureBox1
         '
@@ -1191,7 +1191,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Label43)
         Me.Controls.Add(Me.GroupBox5)
         Me.Controls.Add(Me.GroupBox6)
-        Me.Controls.Add(Me.btnPersnolInformation)
+        Me.Controls.Add(Me.btnPersonalInformation)
         Me.Controls.Add(Me.GroupBox4)
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.GroupBox2)
@@ -1268,7 +1268,7 @@ Partial Class Form1
     Friend WithEvents Label31 As System.Windows.Forms.Label
     Friend WithEvents Label30 As System.Windows.Forms.Label
     Friend WithEvents Label29 As System.Windows.Forms.Label
-    Friend WithEvents btnPersnolInformation As System.Windows.Forms.Button
+    Friend WithEvents btnPersonalInformation As System.Windows.Forms.Button
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label

@@ -111,7 +111,7 @@ Public Class Form1
     Private Sub txtD24_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD24.TextChanged
         CalcValues()
     End Sub
-    Private Sub btnPersnolInformation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPersnolInformation.Click
+    Private Sub btnPersonalInformation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPersonalInformation.Click
         frmPersonalInfo.ShowDialog()
     End Sub
     Private Sub txtA2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtA2.Enter
