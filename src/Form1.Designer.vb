@@ -123,7 +123,7 @@ Partial Class Form1
         Me.Label40 = New System.Windows.Forms.Label
         Me.Label41 = New System.Windows.Forms.Label
         Me.Label42 = New System.Windows.Forms.Label
-        Me.Label43 = New System.Windows.Forms.Label
+        Me.lblVisitWebsite = New System.Windows.Forms.Label
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
         Me.GroupBox4.SuspendLayout()
@@ -1170,17 +1170,17 @@ Partial Class Form1
         Me.Label42.TabIndex = 8
         Me.Label42.Text = "Name"
         '
-        'Label43
+        'lblVisitWebsite
         '
-        Me.Label43.AutoSize = True
-        Me.Label43.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Label43.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label43.ForeColor = System.Drawing.Color.FromArgb(CType(CType(12, Byte), Integer), CType(CType(83, Byte), Integer), CType(CType(144, Byte), Integer))
-        Me.Label43.Location = New System.Drawing.Point(12, 681)
-        Me.Label43.Name = "Label43"
-        Me.Label43.Size = New System.Drawing.Size(278, 16)
-        Me.Label43.TabIndex = 77
-        Me.Label43.Text = "Visit Website: www.futurenow.example"
+        Me.lblVisitWebsite.AutoSize = True
+        Me.lblVisitWebsite.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lblVisitWebsite.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblVisitWebsite.ForeColor = System.Drawing.Color.FromArgb(CType(CType(12, Byte), Integer), CType(CType(83, Byte), Integer), CType(CType(144, Byte), Integer))
+        Me.lblVisitWebsite.Location = New System.Drawing.Point(12, 681)
+        Me.lblVisitWebsite.Name = "lblVisitWebsite"
+        Me.lblVisitWebsite.Size = New System.Drawing.Size(278, 16)
+        Me.lblVisitWebsite.TabIndex = 77
+        Me.lblVisitWebsite.Text = "Visit Website: www.futurenow.example"
         '
         'Form1
         '
@@ -1188,7 +1188,7 @@ Partial Class Form1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(1028, 746)
-        Me.Controls.Add(Me.Label43)
+        Me.Controls.Add(Me.lblVisitWebsite)
         Me.Controls.Add(Me.GroupBox5)
         Me.Controls.Add(Me.GroupBox6)
         Me.Controls.Add(Me.btnPersonalInformation)
@@ -1325,6 +1325,6 @@ Partial Class Form1
     Friend WithEvents Label40 As System.Windows.Forms.Label
     Friend WithEvents Label41 As System.Windows.Forms.Label
     Friend WithEvents Label42 As System.Windows.Forms.Label
-    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents lblVisitWebsite As System.Windows.Forms.Label
 
 End Class

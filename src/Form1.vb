@@ -692,16 +692,16 @@ Public Class Form1
         End
     End Sub
 
-    Private Sub Label43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label43.Click
+    Private Sub lblVisitWebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblVisitWebsite.Click
         System.Diagnostics.Process.Start("http://www.futurenow.example")
     End Sub
 
-    Private Sub Label43_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label43.MouseEnter
-        Label43.ForeColor = Color.FromArgb(249, 151, 52)
+    Private Sub lblVisitWebsite_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblVisitWebsite.MouseEnter
+        lblVisitWebsite.ForeColor = Color.FromArgb(249, 151, 52)
     End Sub
 
-    Private Sub Label43_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label43.MouseLeave
+    Private Sub lblVisitWebsite_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblVisitWebsite.MouseLeave
         ' Must match the ForeColor set in the designer, so the link returns to its resting colour.
-        Label43.ForeColor = Color.FromArgb(12, 83, 144)
+        lblVisitWebsite.ForeColor = Color.FromArgb(12, 83, 144)
     End Sub
 End Class
