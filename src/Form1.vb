@@ -82,16 +82,16 @@ Public Class Form1
     Private Sub txtD2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD2.TextChanged
         CalcValues()
     End Sub
-    Private Sub txtE2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtE2.TextChanged
+    Private Sub txtE2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtE2.TextChanged
         CalcValues()
     End Sub
-    Private Sub txtF2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtF2.TextChanged
+    Private Sub txtF2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtF2.TextChanged
         CalcValues()
     End Sub
-    Private Sub txtG2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtG2.TextChanged
+    Private Sub txtG2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtG2.TextChanged
         CalcValues()
     End Sub
-    Private Sub txtH2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtH2.TextChanged
+    Private Sub txtH2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtH2.TextChanged
         CalcValues()
     End Sub
     Private Sub txtB17_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB17.TextChanged
