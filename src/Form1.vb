@@ -264,7 +264,7 @@ Public Class Form1
             client.Credentials = New System.Net.NetworkCredential("mailer@futurenow.example", Environment.GetEnvironmentVariable("FUTURENOW_SMTP_PASSWORD"))
             client.Send(message)
         Catch ex As Exception
-            System.Windows.Forms.MessageBox.Show("Email sending fail due to smtp error: " + ex.Message.ToString(), "FutureNow")
+            System.Windows.Forms.MessageBox.Show("Email sending fail due to smtp error: " + ex.Message, "FutureNow")
         End Try
 
 
@@ -587,8 +587,6 @@ Public Class Form1
             Dim htmlText As String = reader.ReadToEnd()
             reader.Close()
 
-            Dim doc As New iTextSharp.text.Document(iTextSharp.text.PageSize.A4, 40.0F, 40.0F, 30.0F, 30.0F)
-            Dim str As IO.StringReader = New IO.StringReader(htmlText)
             Dim document As New iTextSharp.text.Document(iTextSharp.text.PageSize.A4, 40.0F, 40.0F, 30.0F, 30.0F)
             ' Removing and re-adding ".pdf" yields one extension: "plan" and "plan.pdf" both
             ' become "plan.pdf". FileMode.Create overwrites an existing file.
@@ -609,7 +607,7 @@ Public Class Form1
             End Using
 
         Catch ex As Exception
-            MessageBox.Show("PDF fail due to error: " + ex.Message.ToString(), "FutureNow")
+            MessageBox.Show("PDF fail due to error: " + ex.Message, "FutureNow")
         End Try
     End Sub
 
